@@ -778,7 +778,7 @@ Partial Class ac
         DataGridViewCellStyle14.SelectionForeColor = System.Drawing.Color.NavajoWhite
         Me.DataGridViewX1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle14
         Me.DataGridViewX1.ColumnHeadersHeight = 30
-        Me.DataGridViewX1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.RecordNumberDataGridViewTextBoxColumn, Me.FirstNameDataGridViewTextBoxColumn, Me.LastNameDataGridViewTextBoxColumn, Me.TitleDataGridViewTextBoxColumn, Me.DateOfBirthDataGridViewTextBoxColumn})
+        Me.DataGridViewX1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.RecordNumberDataGridViewTextBoxColumn, Me.FirstNameDataGridViewTextBoxColumn, Me.LastNameDataGridViewTextBoxColumn, Me.TitleDataGridViewTextBoxColumn, Me.DateOfBirthDataGridViewTextBoxColumn, Me.HomePhoneDataGridViewTextBoxColumn, Me.CellPhoneDataGridViewTextBoxColumn, Me.FaxPhoneDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.StreetDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.PostalCodeDataGridViewTextBoxColumn, Me.EMailAddressDataGridViewTextBoxColumn})
         Me.DataGridViewX1.DataMember = "Sheet1"
         Me.DataGridViewX1.DataSource = Me.Famdb09DataSet
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -804,7 +804,7 @@ Partial Class ac
         '
         'RecordNumberDataGridViewTextBoxColumn
         '
-        Me.RecordNumberDataGridViewTextBoxColumn.DataPropertyName = "Record Number"
+        Me.RecordNumberDataGridViewTextBoxColumn.DataPropertyName = "Record_Number"
         DataGridViewCellStyle17.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle17.Format = "F0"
         DataGridViewCellStyle17.NullValue = Nothing
@@ -815,7 +815,7 @@ Partial Class ac
         '
         'FirstNameDataGridViewTextBoxColumn
         '
-        Me.FirstNameDataGridViewTextBoxColumn.DataPropertyName = "First Name"
+        Me.FirstNameDataGridViewTextBoxColumn.DataPropertyName = "First_Name"
         DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.FirstNameDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle18
         Me.FirstNameDataGridViewTextBoxColumn.HeaderText = "First Name"

@@ -29,6 +29,11 @@ Public Class ac
         Call DataGridViewExportControl1_ButtonClick(sender, e)
     End Sub
 
+    Private Sub DataGridViewExportControl1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        DataGridViewExportControl.DataGridView = DataGridViewX1
+        DataGridViewExportControl.Export()
+    End Sub
+
 
     Private Sub Sheet1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

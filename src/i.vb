@@ -1,0 +1,48 @@
+Imports Mono.Data.Sqlite
+
+Namespace i
+
+    ''' <summary>
+    ''' The Sheet1TableAdapter: reads Sheet1 of famdb09.db and writes rows back with the
+    ''' parameterised INSERT, UPDATE and DELETE that the command builder makes.
+    ''' </summary>
+    Public Class x
+        Private ReadOnly adapter As New SqliteDataAdapter("SELECT * FROM Sheet1", My.Settings.famdb09ConnectionString)
+        Private ReadOnly builder As New SqliteCommandBuilder(adapter)
+
+        Public Property ClearBeforeFill As Boolean
+
+        Public Function Fill(ByVal dataTable As DataTable) As Integer
+            If ClearBeforeFill Then dataTable.Clear()
+            Return adapter.Fill(dataTable)
+        End Function
+
+        Public Function Update(ByVal ParamArray dataRows As DataRow()) As Integer
+            Return adapter.Update(dataRows)
+        End Function
+    End Class
+
+    ''' <summary>The TableAdapterManager: writes the changed rows of the data set in UpdateOrder.</summary>
+    Public Class y
+
+        Public Enum z
+            InsertUpdateDelete
+            UpdateInsertDelete
+        End Enum
+
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        Public Property Sheet1TableAdapter As x
+        Public Property UpdateOrder As z
+
+        Public Function UpdateAll(ByVal dataSet As s) As Integer
+            Dim order As DataViewRowState() = {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
+            If UpdateOrder = z.UpdateInsertDelete Then order = {DataViewRowState.ModifiedCurrent, DataViewRowState.Added, DataViewRowState.Deleted}
+            Dim count As Integer = 0
+            For Each state As DataViewRowState In order
+                count += Sheet1TableAdapter.Update(dataSet.Sheet1.Select(Nothing, Nothing, state))
+            Next
+            Return count
+        End Function
+    End Class
+
+End Namespace
