@@ -25,7 +25,7 @@ Public Class ac
         TabControl1.Visible = False
         Me.ToolStripProgressBar1.Visible = False
     End Sub
-    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Call DataGridViewExportControl1_ButtonClick(sender, e)
     End Sub
 
@@ -111,7 +111,7 @@ Public Class ac
     ''' <summary>
     ''' Looks up a name typed in TextBox3 and writes the matching record number into TextBox4.
     ''' </summary>
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
 
         Dim NewRow As DataGridView
         NewRow = TryCast(sender, DataGridView)
@@ -137,10 +137,8 @@ Public Class ac
 
         Next
 
-        ' The second pass compares against column 2. It starts at row t, which is 13 if any
-        ' first-name row matched and 0 otherwise. For example, with a first-name hit, rows 0 to 12
-        ' are not checked here.
-        For p = t To DataGridViewX1.Rows.Count - 1
+        ' The second pass compares every row against column 2.
+        For p = 0 To DataGridViewX1.Rows.Count - 1
             If Me.TextBox3.Text = DataGridViewX1.Rows(p).Cells(2).FormattedValue Then
                 myIndex = p
                 For j = t To 13
@@ -155,7 +153,7 @@ Public Class ac
         Next
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 
         ' Clears only the card boxes. The bound row and the table are left unchanged.
         Me.Record_NumberTextBox.Text = ""
@@ -178,8 +176,15 @@ Public Class ac
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-       
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        Application.Exit()
+    End Sub
+
+    ''' <summary>
+    ''' Options > Back To MainForm: closing this form brings mf back (ac_FormClosing).
+    ''' </summary>
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+        Me.Close()
     End Sub
 
    

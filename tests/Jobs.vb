@@ -1,6 +1,10 @@
 ''' <summary>One test a job, driving the forms as the program joins them.</summary>
 Public Class Jobs
 
+    Private Shared Function CardBoxes(ByVal records As h.ac) As TextBox()
+        Return {records.Record_NumberTextBox, records.First_NameTextBox, records.Last_NameTextBox, records.TitleTextBox, records.Date_of_BirthTextBox, records.Home_PhoneTextBox, records.Cell_PhoneTextBox, records.Fax_PhoneTextBox, records.AddressTextBox, records.StreetTextBox, records.CityTextBox, records.StateTextBox, records.Postal_CodeTextBox, records.E_Mail_AddressTextBox}
+    End Function
+
     <Fact>
     Public Sub StartOpensRecordsWithTabsAndHidesMain()
         UseDatabase(Person(1, "Ann", "Lee", "555-1"))
@@ -28,6 +32,97 @@ Public Class Jobs
                 Assert.Equal(people(r).Select(Function(field) CStr(field)), records.DataGridViewX1.Rows(r).Cells.Cast(Of DataGridViewCell).Select(Function(cell) CStr(cell.FormattedValue)))
             Next
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub RowClickFillsTheCard()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
+            records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(1).Cells(0)
+            Assert.Equal(Person(2, "Bob", "Ray", "555-2").Select(Function(field) CStr(field)), CardBoxes(records).Select(Function(box) box.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchSelectsHomePhoneMatchesAndShowsTheLast()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-1"))
+            records.TabControl1.SelectedTabIndex = 2
+            records.TextBox4.Text = "555-1"
+            records.Button1.PerformClick()
+            Assert.True(records.DataGridViewX1.Rows(0).Cells(13).Selected)
+            Assert.False(records.DataGridViewX1.Rows(1).Cells(13).Selected)
+            Assert.True(records.DataGridViewX1.Rows(2).Cells(13).Selected)
+            Assert.Equal({"3", "Cy", "Fox", "193", "555-1", "mail3"}, {records.Record_NumberTextBox1.Text, records.First_NameTextBox1.Text, records.Last_NameTextBox1.Text, records.Date_of_BirthTextBox1.Text, records.Home_PhoneTextBox1.Text, records.E_Mail_AddressTextBox1.Text})
+
+            ' An empty or unknown phone matches nothing and leaves the boxes as they are.
+            For Each phone As String In {"", "555-9"}
+                records.TextBox4.Text = phone
+                records.Button1.PerformClick()
+                Assert.Equal("3", records.Record_NumberTextBox1.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FindNameTakesALastNameMatchInAnEarlierRow()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Smith", "555-1"), Person(2, "Smith", "Ray", "555-2"))
+            records.TextBox3.Text = "Smith"
+            records.ToolStripButton4.PerformClick()
+            Assert.Equal("1", records.TextBox4.Text)
+
+            records.TextBox3.Text = "Ray"
+            records.ToolStripButton4.PerformClick()
+            Assert.Equal("2", records.TextBox4.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearAllEmptiesTheCardOnly()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+            records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(0).Cells(1)
+            records.ToolStripButton1.PerformClick()
+            Assert.All(CardBoxes(records), Sub(box) Assert.Equal("", box.Text))
+            Assert.Null(records.Famdb09DataSet.GetChanges())
+            Assert.Equal("Ann", records.DataGridViewX1.Rows(0).Cells(1).FormattedValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheGridAsCsv()
+        Dim file As String = IO.Path.GetTempFileName()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob ""B""", "Ray", "555-2"))
+            records.DataGridViewExportControl.FileName = file
+            records.ToolStripButton2.PerformClick()
+        End Using
+        Dim lines As String() = IO.File.ReadAllLines(file)
+        Assert.Equal(3, lines.Length)
+        Assert.StartsWith("""Record Number"",""First Name"",""Last Name"",""Company"",""Date of Birth"",""Home_Phone""", lines(0))
+        Assert.Equal("""1"",""Ann"",""Lee"",""Title1"",""191"",""555-1"",""Cell1"",""Fax1"",""Address1"",""Street1"",""City1"",""State1"",""Code1"",""mail1""", lines(1))
+        Assert.StartsWith("""2"",""Bob """"B"""""",""Ray""", lines(2))
+    End Sub
+
+    <Fact>
+    Public Sub BackToMainFormClosesRecordsAndShowsMain()
+        UseDatabase(Person(1, "Ann", "Lee", "555-1"))
+        Dim main As h.mf = Global.h.My.MyProject.Forms.mf
+        main.Show()
+        main.Button1.PerformClick()
+        Dim records As h.ac = Global.h.My.MyProject.Forms.ac
+        Try
+            records.ToolStripMenuItem9.PerformClick()
+            Assert.True(records.IsDisposed)
+            Assert.True(main.Visible)
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExitApplicationClosesEveryForm()
+        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+        Dim main As h.mf = Global.h.My.MyProject.Forms.mf
+        records.ToolStripButton5.PerformClick()
+        Assert.True(records.IsDisposed)
+        Assert.True(main.IsDisposed)
     End Sub
 
 End Class
