@@ -35,8 +35,31 @@ Public Class ac
     End Sub
 
 
-    Private Sub Sheet1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Save Data: ends the grid's and the navigator's edits and writes the table to famdb09.
+    ''' </summary>
+    Private Sub Sheet1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sheet1BindingNavigatorSaveItem.Click
+        Me.DataGridViewX1.EndEdit()
+        Me.BindingContext(Me.Famdb09DataSet, "Sheet1").EndCurrentEdit()
+        Me.Sheet1BindingSource.EndEdit()
+        ' Mono's navigator stays on its old row after Add new, so a row still being added is ended here.
+        Dim added As DataRowView = Me.Sheet1BindingSource.List.Cast(Of DataRowView)().LastOrDefault()
+        If added IsNot Nothing AndAlso added.IsNew Then added.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Famdb09DataSet)
+    End Sub
 
+    ''' <summary>
+    ''' Delete: removes the record whose record number is in TextBox4 from the grid and famdb09.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim recordNumber As Integer
+        If Integer.TryParse(TextBox4.Text, recordNumber) Then
+            Dim row As DataRow = Me.Famdb09DataSet.Sheet1.Rows.Find(recordNumber)
+            If row IsNot Nothing Then
+                row.Delete()
+                Me.Sheet1TableAdapter.Update(row)
+            End If
+        End If
     End Sub
 
     Private Sub DataGridViewX1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)

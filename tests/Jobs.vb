@@ -101,6 +101,38 @@ Public Class Jobs
     End Sub
 
     <Fact>
+    Public Sub SaveDataWritesGridEditsAndNavigatorAdds()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+            records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(0).Cells(3)
+            records.DataGridViewX1.BeginEdit(True)
+            records.DataGridViewX1.EditingControl.Text = "Boss"
+            records.BindingNavigatorAddNewItem.PerformClick()
+            records.Sheet1BindingNavigatorSaveItem.PerformClick()
+        End Using
+        Dim table As DataTable = Saved()
+        Assert.Equal(2, table.Rows.Count)
+        Assert.Equal("Boss", table.Rows.Find(1)("Title"))
+        Assert.NotNull(table.Rows.Find(2))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheNumberedRecordOnly()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
+            records.TabControl1.SelectedTabIndex = 2
+            For Each number As String In {"", "9", "x"}
+                records.TextBox4.Text = number
+                records.Button2.PerformClick()
+            Next
+            Assert.Equal(2, Saved().Rows.Count)
+
+            records.TextBox4.Text = "1"
+            records.Button2.PerformClick()
+            Assert.Equal(1, records.DataGridViewX1.Rows.Count)
+            Assert.Equal({2}, Saved().Rows.Cast(Of DataRow).Select(Function(row) CInt(row("Record_Number"))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BackToMainFormClosesRecordsAndShowsMain()
         UseDatabase(Person(1, "Ann", "Lee", "555-1"))
         Dim main As h.mf = Global.h.My.MyProject.Forms.mf
