@@ -7,11 +7,8 @@ Public Class Jobs
 
     <Fact>
     Public Sub StartOpensRecordsWithTabsAndHidesMain()
-        UseDatabase(Person(1, "Ann", "Lee", "555-1"))
+        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
         Dim main As h.mf = Global.h.My.MyProject.Forms.mf
-        main.Show()
-        main.Button1.PerformClick()
-        Dim records As h.ac = Global.h.My.MyProject.Forms.ac
         Try
             Assert.True(records.Visible)
             Assert.True(records.TabControl1.Visible)
@@ -101,18 +98,19 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub SaveDataWritesGridEditsAndNavigatorAdds()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+    Public Sub SaveDataWritesGridEditsAndNavigatorAddsAndDeletes()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
             records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(0).Cells(3)
             records.DataGridViewX1.BeginEdit(True)
             records.DataGridViewX1.EditingControl.Text = "Boss"
+            records.Sheet1BindingSource.Position = 1
+            records.BindingNavigatorDeleteItem.PerformClick()
             records.BindingNavigatorAddNewItem.PerformClick()
             records.Sheet1BindingNavigatorSaveItem.PerformClick()
         End Using
         Dim table As DataTable = Saved()
-        Assert.Equal(2, table.Rows.Count)
+        Assert.Equal({1, 3}, table.Rows.Cast(Of DataRow).Select(Function(row) CInt(row("Record_Number"))))
         Assert.Equal("Boss", table.Rows.Find(1)("Title"))
-        Assert.NotNull(table.Rows.Find(2))
     End Sub
 
     <Fact>
@@ -134,11 +132,8 @@ Public Class Jobs
 
     <Fact>
     Public Sub BackToMainFormClosesRecordsAndShowsMain()
-        UseDatabase(Person(1, "Ann", "Lee", "555-1"))
+        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
         Dim main As h.mf = Global.h.My.MyProject.Forms.mf
-        main.Show()
-        main.Button1.PerformClick()
-        Dim records As h.ac = Global.h.My.MyProject.Forms.ac
         Try
             records.ToolStripMenuItem9.PerformClick()
             Assert.True(records.IsDisposed)

@@ -10,8 +10,11 @@ Module Records
         Return {number, first, last, "Title" & number, "19" & number, phone, "Cell" & number, "Fax" & number, "Address" & number, "Street" & number, "City" & number, "State" & number, "Code" & number, "mail" & number}
     End Function
 
-    ''' <summary>Makes a new famdb09.db holding the rows and points the program at it.</summary>
-    Sub UseDatabase(ByVal ParamArray rows As Object()())
+    ''' <summary>
+    ''' Makes a new famdb09.db holding the rows, points the program at it and opens ac from mf's
+    ''' button, as the program does.
+    ''' </summary>
+    Function OpenRecords(ByVal ParamArray rows As Object()()) As h.ac
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
@@ -29,11 +32,6 @@ Module Records
                 End Using
             Next
         End Using
-    End Sub
-
-    ''' <summary>Opens ac from mf's button, as the program does, over a new famdb09.db holding the rows.</summary>
-    Function OpenRecords(ByVal ParamArray rows As Object()()) As h.ac
-        UseDatabase(rows)
         Global.h.My.MyProject.Forms.mf.Show()
         Global.h.My.MyProject.Forms.mf.Button1.PerformClick()
         Return Global.h.My.MyProject.Forms.ac
