@@ -885,6 +885,10 @@ Partial Class ac
         Me.Sheet1BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)
         Me.Sheet1BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Sheet1BindingNavigatorSaveItem})
         Me.Sheet1BindingNavigator.Location = New System.Drawing.Point(0, 25)
+        Me.Sheet1BindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.Sheet1BindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.Sheet1BindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.Sheet1BindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
         Me.Sheet1BindingNavigator.Name = "Sheet1BindingNavigator"
         Me.Sheet1BindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
         Me.Sheet1BindingNavigator.Size = New System.Drawing.Size(600, 29)

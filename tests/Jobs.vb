@@ -131,6 +131,21 @@ Public Class Jobs
     End Sub
 
     <Fact>
+    Public Sub NavigatorMovesThroughTheRecordsAndDeletesTheOneMovedTo()
+        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-3"))
+            For Each move As Tuple(Of ToolStripButton, Integer) In {Tuple.Create(records.BindingNavigatorMoveNextItem, 1), Tuple.Create(records.BindingNavigatorMoveLastItem, 2), Tuple.Create(records.BindingNavigatorMovePreviousItem, 1), Tuple.Create(records.BindingNavigatorMoveFirstItem, 0)}
+                move.Item1.PerformClick()
+                Assert.Equal(move.Item2, records.Sheet1BindingSource.Position)
+                Assert.Equal(CStr(move.Item2 + 1), records.BindingNavigatorPositionItem.Text)
+            Next
+            records.BindingNavigatorMoveLastItem.PerformClick()
+            records.BindingNavigatorDeleteItem.PerformClick()
+            records.Sheet1BindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({1, 2}, Saved().Rows.Cast(Of DataRow).Select(Function(row) CInt(row("Record_Number"))))
+    End Sub
+
+    <Fact>
     Public Sub BackToMainFormClosesRecordsAndShowsMain()
         Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
         Dim main As h.mf = Global.h.My.MyProject.Forms.mf
