@@ -96,7 +96,8 @@ Public Class ac
 
    
     ''' <summary>
-    ''' Search handler for Button1. It finds rows whose column 5 matches TextBox4.
+    ''' Search handler for Button1. It finds rows whose record number (column 0) or home phone
+    ''' (column 5) matches TextBox4.
     ''' </summary>
     Private Sub TabItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -108,7 +109,7 @@ Public Class ac
         For i = 0 To DataGridViewX1.Rows.Count - 1
             ' Every matching row is selected and copied in turn, so when several rows match, the
             ' last one is what the boxes show.
-            If Me.TextBox4.Text = DataGridViewX1.Rows(i).Cells(5).FormattedValue Then
+            If Me.TextBox4.Text = DataGridViewX1.Rows(i).Cells(0).FormattedValue OrElse Me.TextBox4.Text = DataGridViewX1.Rows(i).Cells(5).FormattedValue Then
                 myIndex = i
                 For j = 0 To 13
 

@@ -40,7 +40,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub SearchSelectsHomePhoneMatchesAndShowsTheLast()
+    Public Sub SearchSelectsRecordNumberAndHomePhoneMatchesAndShowsTheLast()
         Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-1"))
             records.TabControl1.SelectedTabIndex = 2
             records.TextBox4.Text = "555-1"
@@ -56,6 +56,13 @@ Public Class Jobs
                 records.Button1.PerformClick()
                 Assert.Equal("3", records.Record_NumberTextBox1.Text)
             Next
+
+            ' The record number that Find Name leaves in the box finds that record.
+            records.TextBox3.Text = "Bob"
+            records.ToolStripButton4.PerformClick()
+            records.Button1.PerformClick()
+            Assert.True(records.DataGridViewX1.Rows(1).Cells(13).Selected)
+            Assert.Equal({"2", "Bob", "555-2"}, {records.Record_NumberTextBox1.Text, records.First_NameTextBox1.Text, records.Home_PhoneTextBox1.Text})
         End Using
     End Sub
 
