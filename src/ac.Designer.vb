@@ -779,8 +779,7 @@ Partial Class ac
         Me.DataGridViewX1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle14
         Me.DataGridViewX1.ColumnHeadersHeight = 30
         Me.DataGridViewX1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.RecordNumberDataGridViewTextBoxColumn, Me.FirstNameDataGridViewTextBoxColumn, Me.LastNameDataGridViewTextBoxColumn, Me.TitleDataGridViewTextBoxColumn, Me.DateOfBirthDataGridViewTextBoxColumn, Me.HomePhoneDataGridViewTextBoxColumn, Me.CellPhoneDataGridViewTextBoxColumn, Me.FaxPhoneDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.StreetDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.PostalCodeDataGridViewTextBoxColumn, Me.EMailAddressDataGridViewTextBoxColumn})
-        Me.DataGridViewX1.DataMember = "Sheet1"
-        Me.DataGridViewX1.DataSource = Me.Famdb09DataSet
+        Me.DataGridViewX1.DataSource = Me.Sheet1BindingSource
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle15.BackColor = System.Drawing.Color.FromArgb(CType(CType(225, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         DataGridViewCellStyle15.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)

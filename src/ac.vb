@@ -40,7 +40,6 @@ Public Class ac
     ''' </summary>
     Private Sub Sheet1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sheet1BindingNavigatorSaveItem.Click
         Me.DataGridViewX1.EndEdit()
-        Me.BindingContext(Me.Famdb09DataSet, "Sheet1").EndCurrentEdit()
         Me.Sheet1BindingSource.EndEdit()
         ' Mono's navigator stays on its old row after Add new, so a row still being added is ended here.
         Dim added As DataRowView = Me.Sheet1BindingSource.List.Cast(Of DataRowView)().LastOrDefault()

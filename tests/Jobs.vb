@@ -144,6 +144,7 @@ Public Class Jobs
                 move.Item1.PerformClick()
                 Assert.Equal(move.Item2, records.Sheet1BindingSource.Position)
                 Assert.Equal(CStr(move.Item2 + 1), records.BindingNavigatorPositionItem.Text)
+                Assert.Equal(move.Item2, records.DataGridViewX1.CurrentRow.Index)
             Next
             records.BindingNavigatorMoveLastItem.PerformClick()
             records.BindingNavigatorDeleteItem.PerformClick()
