@@ -117,7 +117,7 @@ Public Class ac
                 Me.Record_NumberTextBox1.Text = DataGridViewX1.Rows(myIndex).Cells(0).FormattedValue
                 Me.First_NameTextBox1.Text = DataGridViewX1.Rows(myIndex).Cells(1).FormattedValue
                 Me.Last_NameTextBox1.Text = DataGridViewX1.Rows(myIndex).Cells(2).FormattedValue
-                Me.TitleTextBox.Text = DataGridViewX1.Rows(myIndex).Cells(3).FormattedValue
+                Me.CompanyBox.Text = DataGridViewX1.Rows(myIndex).Cells(3).FormattedValue
                 Me.Date_of_BirthTextBox1.Text = DataGridViewX1.Rows(myIndex).Cells(4).FormattedValue
                 Me.Home_PhoneTextBox1.Text = DataGridViewX1.Rows(myIndex).Cells(5).FormattedValue
 
