@@ -22,12 +22,11 @@ Namespace i
         End Function
     End Class
 
-    ''' <summary>The TableAdapterManager: writes the changed rows of the data set in UpdateOrder.</summary>
+    ''' <summary>The TableAdapterManager: writes the data set's added, then changed, then deleted rows.</summary>
     Public Class y
 
         Public Enum z
             InsertUpdateDelete
-            UpdateInsertDelete
         End Enum
 
         Public Property BackupDataSetBeforeUpdate As Boolean
@@ -35,10 +34,8 @@ Namespace i
         Public Property UpdateOrder As z
 
         Public Function UpdateAll(ByVal dataSet As s) As Integer
-            Dim order As DataViewRowState() = {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
-            If UpdateOrder = z.UpdateInsertDelete Then order = {DataViewRowState.ModifiedCurrent, DataViewRowState.Added, DataViewRowState.Deleted}
             Dim count As Integer = 0
-            For Each state As DataViewRowState In order
+            For Each state As DataViewRowState In {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
                 count += Sheet1TableAdapter.Update(dataSet.Sheet1.Select(Nothing, Nothing, state))
             Next
             Return count
