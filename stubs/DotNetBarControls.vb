@@ -16,6 +16,22 @@ Namespace DevComponents.DotNetBar.Controls
         Public Sub New()
             AllowUserToAddRows = False
         End Sub
+
+        ''' <summary>
+        ''' Mono's grid adds a second row when its BindingSource ends a row that Add new made, so
+        ''' once that change is handled, a grid with more rows than its source is drawn again from it.
+        ''' </summary>
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim source As BindingSource = TryCast(DataSource, BindingSource)
+            If source Is Nothing Then Return
+            AddHandler source.ListChanged,
+                Sub(sender, args)
+                    If args.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso IsHandleCreated Then
+                        BeginInvoke(New MethodInvoker(Sub() If Rows.Count > source.Count Then source.ResetBindings(False)))
+                    End If
+                End Sub
+        End Sub
     End Class
 
     Public Class TextBoxX

@@ -114,6 +114,8 @@ Public Class Jobs
             records.BindingNavigatorDeleteItem.PerformClick()
             records.BindingNavigatorAddNewItem.PerformClick()
             records.Sheet1BindingNavigatorSaveItem.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(2, records.DataGridViewX1.Rows.Count)
         End Using
         Dim table As DataTable = Saved()
         Assert.Equal({1, 3}, table.Rows.Cast(Of DataRow).Select(Function(row) CInt(row("Record_Number"))))
