@@ -99,10 +99,10 @@ Partial Class ac
         Me.TitleDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DateOfBirthDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TabItem1 = New DevComponents.DotNetBar.TabItem(Me.components)
-        Me.Famdb09DataSet = New h.s()
+        Me.Famdb09DataSet = New h.Famdb09DataSet()
         Me.Sheet1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Sheet1TableAdapter = New h.i.x()
-        Me.TableAdapterManager = New h.i.y()
+        Me.Sheet1TableAdapter = New h.Famdb09DataSetTableAdapters.Sheet1TableAdapter()
+        Me.TableAdapterManager = New h.Famdb09DataSetTableAdapters.TableAdapterManager()
         Me.Sheet1BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -879,7 +879,7 @@ Partial Class ac
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Sheet1TableAdapter = Me.Sheet1TableAdapter
-        Me.TableAdapterManager.UpdateOrder = h.i.y.z.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = h.Famdb09DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'Sheet1BindingNavigator
         '
@@ -1369,10 +1369,10 @@ Partial Class ac
     Friend WithEvents TabItem2 As DevComponents.DotNetBar.TabItem
     Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents TabItem3 As DevComponents.DotNetBar.TabItem
-    Friend WithEvents Famdb09DataSet As h.s
+    Friend WithEvents Famdb09DataSet As h.Famdb09DataSet
     Friend WithEvents Sheet1BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Sheet1TableAdapter As h.i.x
-    Friend WithEvents TableAdapterManager As h.i.y
+    Friend WithEvents Sheet1TableAdapter As h.Famdb09DataSetTableAdapters.Sheet1TableAdapter
+    Friend WithEvents TableAdapterManager As h.Famdb09DataSetTableAdapters.TableAdapterManager
     Friend WithEvents Sheet1BindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

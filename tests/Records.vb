@@ -39,8 +39,8 @@ Module Records
 
     ''' <summary>Sheet1 as famdb09.db holds it now, read by a fresh adapter.</summary>
     Function Saved() As DataTable
-        Dim data As New h.s()
-        Call New h.i.x().Fill(data.Sheet1)
+        Dim data As New h.Famdb09DataSet()
+        Call New h.Famdb09DataSetTableAdapters.Sheet1TableAdapter().Fill(data.Sheet1)
         Return data.Sheet1
     End Function
 

@@ -1,12 +1,12 @@
 Imports Mono.Data.Sqlite
 
-Namespace i
+Namespace Famdb09DataSetTableAdapters
 
     ''' <summary>
-    ''' The Sheet1TableAdapter: reads Sheet1 of famdb09.db and writes rows back with the
-    ''' parameterised INSERT, UPDATE and DELETE that the command builder makes.
+    ''' Reads Sheet1 of famdb09.db and writes rows back with the parameterised INSERT,
+    ''' UPDATE and DELETE that the command builder makes.
     ''' </summary>
-    Public Class x
+    Public Class Sheet1TableAdapter
         Private ReadOnly adapter As New SqliteDataAdapter("SELECT * FROM Sheet1", My.Settings.famdb09ConnectionString)
         Private ReadOnly builder As New SqliteCommandBuilder(adapter)
 
@@ -22,18 +22,18 @@ Namespace i
         End Function
     End Class
 
-    ''' <summary>The TableAdapterManager: writes the data set's added, then changed, then deleted rows.</summary>
-    Public Class y
+    ''' <summary>Writes the data set's added, then changed, then deleted rows.</summary>
+    Public Class TableAdapterManager
 
-        Public Enum z
+        Public Enum UpdateOrderOption
             InsertUpdateDelete
         End Enum
 
         Public Property BackupDataSetBeforeUpdate As Boolean
-        Public Property Sheet1TableAdapter As x
-        Public Property UpdateOrder As z
+        Public Property Sheet1TableAdapter As Sheet1TableAdapter
+        Public Property UpdateOrder As UpdateOrderOption
 
-        Public Function UpdateAll(ByVal dataSet As s) As Integer
+        Public Function UpdateAll(ByVal dataSet As Famdb09DataSet) As Integer
             Dim count As Integer = 0
             For Each state As DataViewRowState In {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
                 count += Sheet1TableAdapter.Update(dataSet.Sheet1.Select(Nothing, Nothing, state))

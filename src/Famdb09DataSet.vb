@@ -1,8 +1,7 @@
 ''' <summary>
-''' The Famdb09DataSet: table Sheet1 of famdb09.db, keyed by Record_Number. New rows take the
-''' next record number.
+''' Table Sheet1 of famdb09.db, keyed by Record_Number. New rows take the next record number.
 ''' </summary>
-Public Class s
+Public Class Famdb09DataSet
     Inherits DataSet
 
     Public ReadOnly Property Sheet1 As New DataTable("Sheet1")
