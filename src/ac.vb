@@ -68,9 +68,6 @@ Public Class ac
 
     Private Sub DataGridViewX1_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.RowEnter
 
-        Dim gridRow As DataGridView
-        gridRow = DirectCast(sender, DataGridView)
-
         Dim rownumber As Integer
         rownumber = e.RowIndex
 
@@ -98,10 +95,8 @@ Public Class ac
     ''' Search handler for Button1. It finds rows whose record number (column 0) or home phone
     ''' (column 5) matches TextBox4.
     ''' </summary>
-    Private Sub TabItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim NewRow As DataGridView
-        NewRow = TryCast(sender, DataGridView)
         Dim myIndex As Int32 = 0
         Dim i As Int32 = 0
         Dim j As Int32 = 0
@@ -136,8 +131,6 @@ Public Class ac
     ''' </summary>
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
 
-        Dim NewRow As DataGridView
-        NewRow = TryCast(sender, DataGridView)
         Dim myIndex As Int32 = 0
         Dim i As Int32 = 0
         Dim j As Int32 = 0
