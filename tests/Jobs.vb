@@ -1,14 +1,14 @@
 ''' <summary>One test a job, driving the forms as the program joins them.</summary>
 Public Class Jobs
 
-    Private Shared Function CardBoxes(ByVal records As h.ac) As TextBox()
+    Private Shared Function CardBoxes(ByVal records As h.RecordsForm) As TextBox()
         Return {records.Record_NumberTextBox, records.First_NameTextBox, records.Last_NameTextBox, records.TitleTextBox, records.Date_of_BirthTextBox, records.Home_PhoneTextBox, records.Cell_PhoneTextBox, records.Fax_PhoneTextBox, records.AddressTextBox, records.StreetTextBox, records.CityTextBox, records.StateTextBox, records.Postal_CodeTextBox, records.E_Mail_AddressTextBox}
     End Function
 
     <Fact>
     Public Sub StartOpensRecordsWithTabsAndHidesMain()
-        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
-        Dim main As h.mf = Global.h.My.MyProject.Forms.mf
+        Dim records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+        Dim main As h.MainForm = Global.h.My.MyProject.Forms.MainForm
         Try
             Assert.True(records.Visible)
             Assert.True(records.TabControl1.Visible)
@@ -23,7 +23,7 @@ Public Class Jobs
     <Fact>
     Public Sub LoadShowsEveryRowInFourteenColumns()
         Dim people As Object()() = {Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2")}
-        Using records As h.ac = OpenRecords(people)
+        Using records As h.RecordsForm = OpenRecords(people)
             Assert.Equal(2, records.DataGridViewX1.Rows.Count)
             For r As Integer = 0 To 1
                 Assert.Equal(people(r).Select(Function(field) CStr(field)), records.DataGridViewX1.Rows(r).Cells.Cast(Of DataGridViewCell).Select(Function(cell) CStr(cell.FormattedValue)))
@@ -33,7 +33,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub RowClickFillsTheCard()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
             records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(1).Cells(0)
             Assert.Equal(Person(2, "Bob", "Ray", "555-2").Select(Function(field) CStr(field)), CardBoxes(records).Select(Function(box) box.Text))
         End Using
@@ -41,7 +41,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub SearchSelectsRecordNumberAndHomePhoneMatchesAndShowsTheLast()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-1"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-1"))
             records.TabControl1.SelectedTabIndex = 2
             records.TextBox4.Text = "555-1"
             records.Button1.PerformClick()
@@ -68,7 +68,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub FindNameTakesALastNameMatchInAnEarlierRow()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Smith", "555-1"), Person(2, "Smith", "Ray", "555-2"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Smith", "555-1"), Person(2, "Smith", "Ray", "555-2"))
             records.TextBox3.Text = "Smith"
             records.ToolStripButton4.PerformClick()
             Assert.Equal("1", records.TextBox4.Text)
@@ -81,7 +81,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub ClearAllEmptiesTheCardOnly()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
             records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(0).Cells(1)
             records.ToolStripButton1.PerformClick()
             Assert.All(CardBoxes(records), Sub(box) Assert.Equal("", box.Text))
@@ -93,7 +93,7 @@ Public Class Jobs
     <Fact>
     Public Sub ExportWritesTheGridAsCsv()
         Dim file As String = IO.Path.GetTempFileName()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob ""B""", "Ray", "555-2"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob ""B""", "Ray", "555-2"))
             records.DataGridViewExportControl.FileName = file
             records.ToolStripButton2.PerformClick()
         End Using
@@ -106,7 +106,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub SaveDataWritesGridEditsAndNavigatorAddsAndDeletes()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
             records.DataGridViewX1.CurrentCell = records.DataGridViewX1.Rows(0).Cells(3)
             records.DataGridViewX1.BeginEdit(True)
             records.DataGridViewX1.EditingControl.Text = "Boss"
@@ -124,7 +124,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub DeleteRemovesTheNumberedRecordOnly()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"))
             records.TabControl1.SelectedTabIndex = 2
             For Each number As String In {"", "9", "x"}
                 records.TextBox4.Text = number
@@ -141,7 +141,7 @@ Public Class Jobs
 
     <Fact>
     Public Sub NavigatorMovesThroughTheRecordsAndDeletesTheOneMovedTo()
-        Using records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-3"))
+        Using records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"), Person(2, "Bob", "Ray", "555-2"), Person(3, "Cy", "Fox", "555-3"))
             For Each move As Tuple(Of ToolStripButton, Integer) In {Tuple.Create(records.BindingNavigatorMoveNextItem, 1), Tuple.Create(records.BindingNavigatorMoveLastItem, 2), Tuple.Create(records.BindingNavigatorMovePreviousItem, 1), Tuple.Create(records.BindingNavigatorMoveFirstItem, 0)}
                 move.Item1.PerformClick()
                 Assert.Equal(move.Item2, records.Sheet1BindingSource.Position)
@@ -157,8 +157,8 @@ Public Class Jobs
 
     <Fact>
     Public Sub BackToMainFormClosesRecordsAndShowsMain()
-        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
-        Dim main As h.mf = Global.h.My.MyProject.Forms.mf
+        Dim records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+        Dim main As h.MainForm = Global.h.My.MyProject.Forms.MainForm
         Try
             records.ToolStripMenuItem9.PerformClick()
             Assert.True(records.IsDisposed)
@@ -170,8 +170,8 @@ Public Class Jobs
 
     <Fact>
     Public Sub ExitApplicationClosesEveryForm()
-        Dim records As h.ac = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
-        Dim main As h.mf = Global.h.My.MyProject.Forms.mf
+        Dim records As h.RecordsForm = OpenRecords(Person(1, "Ann", "Lee", "555-1"))
+        Dim main As h.MainForm = Global.h.My.MyProject.Forms.MainForm
         records.ToolStripButton5.PerformClick()
         Assert.True(records.IsDisposed)
         Assert.True(main.IsDisposed)

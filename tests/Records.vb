@@ -11,10 +11,10 @@ Module Records
     End Function
 
     ''' <summary>
-    ''' Makes a new famdb09.db holding the rows, points the program at it and opens ac from mf's
-    ''' button, as the program does.
+    ''' Makes a new famdb09.db holding the rows, points the program at it and opens RecordsForm from
+    ''' MainForm's button, as the program does.
     ''' </summary>
-    Function OpenRecords(ByVal ParamArray rows As Object()()) As h.ac
+    Function OpenRecords(ByVal ParamArray rows As Object()()) As h.RecordsForm
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
@@ -32,9 +32,9 @@ Module Records
                 End Using
             Next
         End Using
-        Global.h.My.MyProject.Forms.mf.Show()
-        Global.h.My.MyProject.Forms.mf.Button1.PerformClick()
-        Return Global.h.My.MyProject.Forms.ac
+        Global.h.My.MyProject.Forms.MainForm.Show()
+        Global.h.My.MyProject.Forms.MainForm.Button1.PerformClick()
+        Return Global.h.My.MyProject.Forms.RecordsForm
     End Function
 
     ''' <summary>Sheet1 as famdb09.db holds it now, read by a fresh adapter.</summary>

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class mf
+Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
@@ -23,14 +23,14 @@ Partial Class mf
         Me.Button1.Text = "Family Records"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'mf
+        'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(280, 100)
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Name = "mf"
+        Me.Name = "MainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Main Form"
         Me.ResumeLayout(False)

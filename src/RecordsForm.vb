@@ -2,19 +2,19 @@ Imports DevComponents.Editors
 Imports DevComponents.Editors.DateTimeAdv
 Imports DevComponents.DotNetBar.Controls 
 Imports DevComponents.Editors.Common
-Public Class ac
+Public Class RecordsForm
     Private extraValue As Object
 
     ''' <summary>
-    ''' Hides this form and brings back mf. The close is not cancelled here, so mf is shown while
-    ''' this form goes away.
+    ''' Hides this form and brings back MainForm. The close is not cancelled here, so MainForm is
+    ''' shown while this form goes away.
     ''' </summary>
-    Private Sub ac_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub RecordsForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Hide()
-        My.Forms.mf.Show()
+        My.Forms.MainForm.Show()
 
     End Sub
-    Private Sub ac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RecordsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Load the table before the search below runs, because that search walks the grid rows.
         Me.Sheet1TableAdapter.Fill(Me.Famdb09DataSet.Sheet1)
@@ -197,7 +197,7 @@ Public Class ac
     End Sub
 
     ''' <summary>
-    ''' Options > Back To MainForm: closing this form brings mf back (ac_FormClosing).
+    ''' Options > Back To MainForm: closing this form brings MainForm back (RecordsForm_FormClosing).
     ''' </summary>
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
         Me.Close()
